@@ -252,16 +252,14 @@ Public Class Form1
             ' large flags in exactly the same order as ImageList1. Its key names are never read
             ' here. The ListView is not sorted, so item index i is the i-th ImageList1 key.
             PictureBox1.Image = ImageList2.Images.Item(ListView1.SelectedIndices(0))
-            ' ListViewItem.ToString gives "ListViewItem: {Name}". Stripping the prefix and the
-            ' brace leaves the item text, which is the ImageList1 key. A name containing "}" would
-            ' lose that character.
-            Label4.Text = ListView1.SelectedItems.Item(0).ToString().Replace("ListViewItem: {", "").Replace("}", "") '--->nom du pays
+            ' The item text is the ImageList1 key.
+            Label4.Text = ListView1.SelectedItems.Item(0).Text '--->nom du pays
             ' The item text is the dictionary key, so every ImageList1 key must appear in
             ' pays_infos with identical spelling and accents.
-            Label2.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(0) '--->capitale (dictionnary)
-            Label6.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(1) & " habitants" '--->population (dict)
-            Label8.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(2) & " km²" '--->superficie (dict)
-            Label10.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).ToString().Replace("ListViewItem: {", "").Replace("}", ""))(3) '--->continent (dict)
+            Label2.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).Text)(0) '--->capitale (dictionnary)
+            Label6.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).Text)(1) & " habitants" '--->population (dict)
+            Label8.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).Text)(2) & " km²" '--->superficie (dict)
+            Label10.Text = pays_infos.Item(ListView1.SelectedItems.Item(0).Text)(3) '--->continent (dict)
         Catch ex As Exception
         End Try
     End Sub
