@@ -11,7 +11,11 @@ Public Class Form3Tests
         For Each ligne As DataGridViewRow In lignes
             If ligne.Cells(0).Value = "Japon" Then japon = ligne
         Next
-        Assert.Equal({"Japon", "Tokyo", "126 050 098", "377 930", "Asie"}, From c As DataGridViewCell In japon.Cells Select CStr(c.Value))
+        Assert.Equal(New Object() {"Japon", "Tokyo", 126050098.0, 377930.0, "Asie"}, From c As DataGridViewCell In japon.Cells Select c.Value)
+        ' A click on the Population header sorts by number, not as text.
+        t.DataGridView1.Sort(t.Column3, System.ComponentModel.ListSortDirection.Ascending)
+        Assert.Equal("Vatican", lignes(0).Cells(0).Value)
+        Assert.Equal("Chine", lignes(196).Cells(0).Value)
         t.Close()
     End Sub
 End Class
