@@ -5,7 +5,7 @@ Public Class Form1
     ''' before any numeric use. For example, "1 411 778 724" becomes 1411778724, which still fits in
     ''' Integer, though a sum of all populations would not.
     ''' </summary>
-    Public pays_infos As New Dictionary(Of String, String()) '---> ("France", New [String]() {"Paris", "67 813 396", "672 051", "Europe"})  
+    Public pays_infos As New Dictionary(Of String, String()) '---> ("France", New String() {"Paris", "67 813 396", "672 051", "Europe"})  
     ''' <summary>
     ''' The dictionary is filled before the list and before the default selection, so any
     ''' SelectedIndexChanged raised further down already finds every name.
